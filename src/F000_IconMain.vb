@@ -1,6 +1,11 @@
 Partial Public Class F000_IconMain
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The language in use: "zh-TW", "zh-CN", or "" for automatic selection.
+    ''' </summary>
+    Public LanguageID As String = ""
+
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click
         ' Only Yes closes the window; No leaves it open. Closing still passes through FormClosing,
         ' which can cancel it.
