@@ -80,7 +80,6 @@ Public Class frm005_系統資料夾
         ' Without this the grid would add its own column for every public property of
         ' EverySpecialDirectory, next to the two designer columns.
         Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.DataSource = AllSpecialDirectory
 
         ' Columns(0) and Columns(1) follow the designer's AddRange order. Each DataPropertyName
         ' string must match an EverySpecialDirectory property name exactly, or the cells stay
@@ -90,6 +89,9 @@ Public Class frm005_系統資料夾
 
         Me.DataGridView1.Columns(1).DataPropertyName = "SpecialDirectoryPath"
         Me.DataGridView1.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
+
+        ' Bound after the DataPropertyName settings: Mono fills the cells only as it binds.
+        Me.DataGridView1.DataSource = AllSpecialDirectory
 
     End Sub
 
