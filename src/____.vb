@@ -51,6 +51,20 @@ Module M001_網路診斷
     End Function
 
     ''' <summary>
+    ''' True when the TCP port on the host accepts a connection.
+    ''' </summary>
+    Public Function 通訊埠連線測試(ByVal IP As String, ByVal Port As Integer) As Boolean
+        Try
+            Using client As New System.Net.Sockets.TcpClient
+                client.Connect(IP, Port)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
     ''' 取得本機IP
     ''' </summary>
     Public Function GetIPaddress(ByVal IP() As String, ByRef MaxIp As Int32) As String

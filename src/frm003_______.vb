@@ -44,10 +44,9 @@ Public Class frm網路診斷程式
                 Label4.Text = "測試中"
                 Windows.Forms.Application.DoEvents()
 
-                ' The second argument of Ping is a timeout in milliseconds. Val stops at the first
-                ' character it can't read, and CInt rounds halves to even: "12.5" gives 12, and an
-                ' empty box gives 0.
-                If My.Computer.Network.Ping(TextBox1.Text, CInt(Val(TextBox2.Text))) Then
+                ' Connects to the port on the target. Val stops at the first character it can't
+                ' read, and CInt rounds halves to even: "12.5" gives 12, and an empty box gives 0.
+                If 通訊埠連線測試(TextBox1.Text, CInt(Val(TextBox2.Text))) Then
                     blContinous = True
                     Label4.Text = "OK"
                 Else

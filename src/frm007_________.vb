@@ -120,7 +120,7 @@ Public Class frm007_連線網際網路診斷
                 End If
 
             Else
-                Label2.Text = "失敗"
+                Label3.Text = "失敗"
                 .Items.Add("取得本機 IP失敗。")
                 .Items.Add("建議: ")
                 .Items.Add("請檢查網路線是否有正確插入網卡，Hub 或 IP分享器端往路線是否正確插入，燈號是否正常。")
@@ -357,10 +357,10 @@ Public Class frm007_連線網際網路診斷
 
     ''' <summary>
     ''' Entries are written from index 1 upward and index 0 is left untouched, so callers loop 1 To
-    ''' dnsCount. One entry is added for each DNS address of an interface that has a gateway, but
-    ''' each entry copies that interface's first DNS and first gateway, so an interface with two DNS
-    ''' servers gives two identical entries. More than 50 entries throws IndexOutOfRangeException on
-    ''' arrays declared (50). NetINI ends as the description of the last interface counted.
+    ''' dnsCount. One entry is added for each DNS address of an interface that has a gateway, and
+    ''' each entry holds that DNS address and the interface's first gateway. More than 50 entries
+    ''' throws IndexOutOfRangeException on arrays declared (50). NetINI ends as the description of
+    ''' the last interface counted. False when no entry was found.
     ''' </summary>
     Public Function 取回網路組態DNS(ByRef NetINI As String, ByRef GateWayIP() As String, ByRef DNSIP() As String, ByRef dnsCount As Integer, _
     Optional ByVal TF As Integer = 0) As Boolean
@@ -375,7 +375,7 @@ Public Class frm007_連線網際網路診斷
                     If myNet.GatewayAddresses.Count > 0 Then
                         j = j + 1
                         NetINI = myNetBoard.Description
-                        DNSIP(j) = myNet.DnsAddresses(0).ToString
+                        DNSIP(j) = myIP.ToString
                         GateWayIP(j) = myNet.GatewayAddresses(0).Address.ToString()
                         Debug.Print(DNSIP(j))
 
@@ -391,8 +391,7 @@ Public Class frm007_連線網際網路診斷
                 Next
             End If
         Next
-        ' Every path returns True, even when no interface matched and dnsCount stays 0.
-        Return True
+        Return j > 0
 
     End Function
 
