@@ -1,7 +1,5 @@
-Imports System.Drawing
 Imports System.Net
 Imports System.Net.Sockets
-Imports NetWork.My
 
 ''' <summary>
 ''' Jobs 8 and 11, run by tests/run.sh inside its test network, whose addresses it hands on in
@@ -18,17 +16,11 @@ Public Class NetworkTests
     Private Shared ReadOnly Red As Integer = Color.FromArgb(192, 64, 0).ToArgb()
 
     Private Shared Function OpenDiagnostic() As frm網路診斷程式
-        Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-        main.Show()
-        main.BtPrintWork.PerformClick()
-        Return Ui.OpenForm(Of frm網路診斷程式)()
+        Return Ui.OpenTool(Of frm網路診斷程式)(Function(m) m.BtPrintWork)
     End Function
 
     Private Shared Function OpenInternet() As frm007_連線網際網路診斷
-        Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-        main.Show()
-        main.Button33.PerformClick()
-        Return Ui.OpenForm(Of frm007_連線網際網路診斷)()
+        Return Ui.OpenTool(Of frm007_連線網際網路診斷)(Function(m) m.Button33)
     End Function
 
     ''' <summary>Runs the diagnostic against target:port and returns the message it ends with.</summary>

@@ -1,21 +1,27 @@
 Imports System.Net
-Imports NetWork.My
 Imports StandIn = SqlServerStandIn.SqlServerStandIn
 
 ''' <summary>Job 10: SQL連線測試 against the SQL Server stand-in of stubs/, on loopback.</summary>
 Public Class SqlTests
 
-    Private Shared Function StartServer(ByVal ParamArray databases() As String) As StandIn
+    ''' <summary>Runs body on the UI thread with a stand-in serving pwsuser/pwsuser and databases.</summary>
+    Private Shared Sub WithServer(ByVal databases() As String, ByVal body As Action(Of Integer))
         Dim server As New StandIn(IPAddress.Loopback, 0, "pwsuser", "pwsuser", databases)
         server.Start()
-        Return server
-    End Function
+        Try
+            Ui.Run(Sub() body(server.Port))
+        Finally
+            server.Stop()
+        End Try
+    End Sub
 
-    Private Shared Function OpenTool() As frm006_SQL連線測試
-        Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-        main.Show()
-        main.Button31.PerformClick()
-        Return Ui.OpenForm(Of frm006_SQL連線測試)()
+    ''' <summary>SQL連線測試 with the remote tab set to 127.0.0.1 and port.</summary>
+    Private Shared Function OpenRemote(ByVal port As Integer) As frm006_SQL連線測試
+        Dim tool = Ui.OpenTool(Of frm006_SQL連線測試)(Function(m) m.Button31)
+        tool.TabControl1.SelectedIndex = 1
+        tool.ComboBox1.Text = "127.0.0.1"
+        tool.TextPort.Text = CStr(port)
+        Return tool
     End Function
 
     ''' <summary>Clicks the test button, answering its message boxes; returns their texts.</summary>
@@ -28,49 +34,33 @@ Public Class SqlTests
 
     <Fact>
     Public Sub RemoteServerPassesEveryStep()
-        Dim server = StartServer("master", "PrintWorks")
-        Try
-            Ui.Run(Sub()
-                       Dim tool = OpenTool()
-                       tool.TabControl1.SelectedIndex = 1
-                       tool.ComboBox1.Text = "127.0.0.1"
-                       tool.TextPort.Text = CStr(server.Port)
+        WithServer({"master", "PrintWorks"},
+                   Sub(port)
+                       Dim tool = OpenRemote(port)
                        Assert.Empty(Connect(tool))
                        Assert.Equal({"OK", "OK", "ok", "OK", "OK"}, {tool.Label2.Text, tool.Label3.Text, tool.Label4.Text, tool.Label6.Text, tool.Label11.Text})
                        Assert.Contains("恭喜您，可以正常連線到SQL 資料庫。", tool.ListBox1.Items.Cast(Of String)())
                    End Sub)
-        Finally
-            server.Stop()
-        End Try
     End Sub
 
     <Fact>
     Public Sub LocalInstanceNameIsCutForThePing()
-        Dim server = StartServer("master", "PrintWorks")
-        Try
-            Ui.Run(Sub()
-                       Dim tool = OpenTool()
+        WithServer({"master", "PrintWorks"},
+                   Sub(port)
+                       Dim tool = OpenRemote(port)
                        tool.TabControl1.SelectedIndex = 0
                        tool.ComboServerName.Text = "127.0.0.1\SQLEXPRESS"
-                       tool.TextPort.Text = CStr(server.Port)
                        Assert.Empty(Connect(tool))
                        Assert.Contains("Ping 127.0.0.1...", tool.ListBox1.Items.Cast(Of String)())
                        Assert.Equal({"OK", "OK"}, {tool.Label6.Text, tool.Label11.Text})
                    End Sub)
-        Finally
-            server.Stop()
-        End Try
     End Sub
 
     <Fact>
     Public Sub FailedLoginsGiveTheirAdvice()
-        Dim server = StartServer("master")
-        Try
-            Ui.Run(Sub()
-                       Dim tool = OpenTool()
-                       tool.TabControl1.SelectedIndex = 1
-                       tool.ComboBox1.Text = "127.0.0.1"
-                       tool.TextPort.Text = CStr(server.Port)
+        WithServer({"master"},
+                   Sub(port)
+                       Dim tool = OpenRemote(port)
                        tool.TextPassword.Text = "wrong"
                        Dim messages = Connect(tool)
                        Assert.StartsWith("Login failed for user 'pwsuser'.", messages.Single())
@@ -84,17 +74,12 @@ Public Class SqlTests
                        Assert.Equal({"OK", "失敗"}, {tool.Label6.Text, tool.Label11.Text})
                        Assert.Contains("印刷管理系統的資料庫不存在，或是已經故障", tool.ListBox1.Items.Cast(Of String)())
                    End Sub)
-        Finally
-            server.Stop()
-        End Try
     End Sub
 
     <Fact>
     Public Sub EmptyUserIsRefusedBeforeAnyConnection()
         Ui.Run(Sub()
-                   Dim tool = OpenTool()
-                   tool.TabControl1.SelectedIndex = 1
-                   tool.ComboBox1.Text = "127.0.0.1"
+                   Dim tool = OpenRemote(1433)
                    tool.TextUser.Text = " "
                    Assert.Equal({"使用者帳號 必須輸入"}, Connect(tool))
                    Assert.Empty(tool.ListBox1.Items)

@@ -4,18 +4,10 @@ Imports NetWork.My
 ''' <summary>Jobs 5, 6, 7 and 9: the tool windows that work on this machine alone.</summary>
 Public Class ToolWindowTests
 
-    ''' <summary>Opens a tool window as the user does: from its button on the main window.</summary>
-    Private Shared Function Open(Of T As Form)(ByVal button As Func(Of F000_IconMain, Button)) As T
-        Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-        main.Show()
-        button(main).PerformClick()
-        Return Ui.OpenForm(Of T)()
-    End Function
-
     <Fact>
     Public Sub DiskInfoListsTheRootDrive()
         Ui.Run(Sub()
-                   Dim tool = Open(Of frm003_本機磁碟資訊)(Function(m) m.Button5)
+                   Dim tool = Ui.OpenTool(Of frm003_本機磁碟資訊)(Function(m) m.Button5)
                    tool.btnGetDriveInfo.PerformClick()
                    Assert.Contains("磁碟機代號：/" & Environment.NewLine & "磁碟標籤：", tool.txtResult.Text)
                    Assert.Contains("磁碟大小：" & New DriveInfo("/").TotalSize & Environment.NewLine, tool.txtResult.Text)
@@ -26,7 +18,7 @@ Public Class ToolWindowTests
     <Fact>
     Public Sub LogicalDisksBindARowPerDrive()
         Ui.Run(Sub()
-                   Dim tool = Open(Of frm004_邏輯磁碟資訊)(Function(m) m.Button27)
+                   Dim tool = Ui.OpenTool(Of frm004_邏輯磁碟資訊)(Function(m) m.Button27)
                    tool.btnGetDriveInfo.PerformClick()
                    Dim names = DriveInfo.GetDrives().Select(Function(d) d.Name)
                    Assert.Equal(names, tool.drivesDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DriveInfo).Name))
@@ -36,7 +28,7 @@ Public Class ToolWindowTests
     <Fact>
     Public Sub SystemFoldersShowEightNamesAndPaths()
         Ui.Run(Sub()
-                   Dim tool = Open(Of frm005_系統資料夾)(Function(m) m.Button1)
+                   Dim tool = Ui.OpenTool(Of frm005_系統資料夾)(Function(m) m.Button1)
                    tool.btnShowSpecialDirectory.PerformClick()
                    Dim rows = tool.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
                    Assert.Equal({"所有使用者的應用程式資料目錄", "目前使用者的應用程式資料目錄", "桌面", "我的文件", "我的音樂", "我的圖片", "程式集", "暫存目錄"},
@@ -49,7 +41,7 @@ Public Class ToolWindowTests
     <Fact>
     Public Sub LanScanListsTheAddressesThatAnswer()
         Ui.Run(Sub()
-                   Dim tool = Open(Of frm002_區域網路掃描)(Function(m) m.bnSchedule)
+                   Dim tool = Ui.OpenTool(Of frm002_區域網路掃描)(Function(m) m.bnSchedule)
                    tool.txtStartIP.Text = "127.0.0.1"
                    tool.txtEndIP.Text = "127.0.0.3"
                    tool.btnScan.PerformClick()
@@ -60,7 +52,7 @@ Public Class ToolWindowTests
     <Fact>
     Public Sub LanScanRefusesAMalformedRange()
         Ui.Run(Sub()
-                   Dim tool = Open(Of frm002_區域網路掃描)(Function(m) m.bnSchedule)
+                   Dim tool = Ui.OpenTool(Of frm002_區域網路掃描)(Function(m) m.bnSchedule)
                    tool.txtStartIP.Text = "127.0.0.x"
                    tool.txtEndIP.Text = "127.0.0.3"
                    Using answers As New Answers("OK")

@@ -3,6 +3,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' One test at a time: some change this machine's test network while they run.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs each test's body on one thread, as the program runs on its one UI thread: the forms'
 ''' default instances (My.Forms) belong to the thread that made them.
@@ -47,6 +50,14 @@ Friend Module Ui
     ''' <summary>The open window of type T, or Nothing.</summary>
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    ''' <summary>Opens a tool window as the user does: from its button on the main window.</summary>
+    Public Function OpenTool(Of T As Form)(ByVal button As Func(Of NetWork.F000_IconMain, Button)) As T
+        Dim main As NetWork.F000_IconMain = NetWork.My.MyProject.Forms.F000_IconMain
+        main.Show()
+        button(main).PerformClick()
+        Return OpenForm(Of T)()
     End Function
 
 End Module
