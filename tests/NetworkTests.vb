@@ -12,6 +12,7 @@ Public Class NetworkTests
     Private Shared ReadOnly Dns2 As String = Environment.GetEnvironmentVariable("NETWORK_TEST_DNS2")
     Private Shared ReadOnly Neighbour As String = Environment.GetEnvironmentVariable("NETWORK_TEST_NEIGHBOUR")
     Private Shared ReadOnly Unused As String = Environment.GetEnvironmentVariable("NETWORK_TEST_UNUSED")
+    Private Shared ReadOnly Adapter As String = Environment.GetEnvironmentVariable("NETWORK_TEST_ADAPTER")
     Private Shared ReadOnly Green As Integer = Color.FromArgb(0, 192, 0).ToArgb()
     Private Shared ReadOnly Red As Integer = Color.FromArgb(192, 64, 0).ToArgb()
 
@@ -142,6 +143,7 @@ Public Class NetworkTests
                    Dim tool = OpenInternet()
                    tool.Button2.PerformClick()
                    Dim lines = tool.ListBox1.Items.Cast(Of String)().ToList()
+                   Assert.Contains("網卡: " & Adapter, lines)
                    Assert.Contains(lines, Function(l) l.StartsWith("   DNS Server ") AndAlso l.EndsWith(": " & Dns))
                    Assert.Contains(lines, Function(l) l.StartsWith("   閘道:") AndAlso l.EndsWith(": " & Gateway))
                End Sub)

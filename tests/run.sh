@@ -11,7 +11,7 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 # The program's host, and a second namespace holding its gateway, two DNS servers and a neighbour.
 host=nwtest-host peer=nwtest-peer
 export NETWORK_TEST_HOST=10.77.0.2 NETWORK_TEST_GATEWAY=10.77.0.1 NETWORK_TEST_DNS=10.77.0.53 NETWORK_TEST_DNS2=10.77.0.54
-export NETWORK_TEST_NEIGHBOUR=10.77.0.7 NETWORK_TEST_UNUSED=10.77.0.9
+export NETWORK_TEST_NEIGHBOUR=10.77.0.7 NETWORK_TEST_UNUSED=10.77.0.9 NETWORK_TEST_ADAPTER=nwtest0
 cleanup() {
   ip netns del $host 2>/dev/null || true
   ip netns del $peer 2>/dev/null || true
@@ -21,10 +21,10 @@ cleanup
 trap cleanup EXIT
 ip netns add $host
 ip netns add $peer
-ip link add nwtest0 netns $host type veth peer name nwtest1 netns $peer
-ip -n $host addr add $NETWORK_TEST_HOST/24 dev nwtest0
+ip link add $NETWORK_TEST_ADAPTER netns $host type veth peer name nwtest1 netns $peer
+ip -n $host addr add $NETWORK_TEST_HOST/24 dev $NETWORK_TEST_ADAPTER
 ip -n $host link set lo up
-ip -n $host link set nwtest0 up
+ip -n $host link set $NETWORK_TEST_ADAPTER up
 ip -n $host route add default via $NETWORK_TEST_GATEWAY
 for a in $NETWORK_TEST_GATEWAY $NETWORK_TEST_DNS $NETWORK_TEST_DNS2 $NETWORK_TEST_NEIGHBOUR; do
   ip -n $peer addr add $a/24 dev nwtest1
