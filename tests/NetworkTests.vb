@@ -24,6 +24,15 @@ Public Class NetworkTests
         Return Ui.OpenTool(Of frm007_連線網際網路診斷)(Function(m) m.Button33)
     End Function
 
+    ''' <summary>Runs 連線網際網路診斷, typing neighbour into its input box.</summary>
+    Private Shared Function RunInternet(ByVal neighbour As String) As frm007_連線網際網路診斷
+        Dim tool = OpenInternet()
+        Using answers As New Answers(neighbour)
+            tool.btnConnect.PerformClick()
+        End Using
+        Return tool
+    End Function
+
     ''' <summary>Runs the diagnostic against target:port and returns the message it ends with.</summary>
     Private Shared Function Diagnose(ByVal tool As frm網路診斷程式, ByVal target As String, ByVal port As Integer) As String
         tool.TextBox1.Text = target
@@ -71,10 +80,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub InternetDiagnosticPassesEveryStep()
         Ui.Run(Sub()
-                   Dim tool = OpenInternet()
-                   Using answers As New Answers(Neighbour)
-                       tool.btnConnect.PerformClick()
-                   End Using
+                   Dim tool = RunInternet(Neighbour)
                    Assert.Equal({"OK", "OK", "OK", "OK", "OK", "OK"},
                                 {tool.Label2.Text, tool.Label3.Text, tool.Label1.Text, tool.Label4.Text, tool.Label5.Text, tool.Label6.Text})
                    Assert.Equal({Green, Green, Green, Green}, {tool.Panel1, tool.Panel2, tool.Panel3, tool.Panel4}.Select(Function(p) p.BackColor.ToArgb()))
@@ -88,10 +94,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub InternetDiagnosticGoesOnPastAnAbsentNeighbour()
         Ui.Run(Sub()
-                   Dim tool = OpenInternet()
-                   Using answers As New Answers(Unused)
-                       tool.btnConnect.PerformClick()
-                   End Using
+                   Dim tool = RunInternet(Unused)
                    Assert.Equal("失敗", tool.Label4.Text)
                    Assert.Equal(Red, tool.Panel2.BackColor.ToArgb())
                    Assert.Equal({"OK", "OK"}, {tool.Label5.Text, tool.Label6.Text})
@@ -103,10 +106,7 @@ Public Class NetworkTests
         Ip("route del default")
         Try
             Ui.Run(Sub()
-                       Dim tool = OpenInternet()
-                       Using answers As New Answers(Neighbour)
-                           tool.btnConnect.PerformClick()
-                       End Using
+                       Dim tool = RunInternet(Neighbour)
                        Assert.Equal("失敗", tool.Label5.Text)
                        Assert.Equal(Red, tool.Panel3.BackColor.ToArgb())
                        Assert.Contains("無法取得閘道器IP，請查驗您的網卡的 TCP/IP 設定。", tool.ListBox1.Items.Cast(Of String)())
