@@ -20,7 +20,6 @@ Module M001_網路診斷
             Message = ex.Message
             GoTo 結束
         End Try
-        Exit Function
 結束:
         Cursor.Current = Cursors.Default
         Exit Function

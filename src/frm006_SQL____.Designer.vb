@@ -325,7 +325,6 @@ Partial Class frm006_SQL連線測試
         Me.TextPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TextPassword.Size = New System.Drawing.Size(161, 26)
         Me.TextPassword.TabIndex = 69
-        Me.TextPassword.Text = "pwsuser"
         '
         'TextUser
         '

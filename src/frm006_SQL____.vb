@@ -259,7 +259,7 @@ Public Class frm006_SQL連線測試
         ' Setting a user ID with Integrated Security left off means SQL Server authentication is
         ' used.
         connectionBuilder.UserID = TextUser.Text
-        connectionBuilder.Password = TextPassword.Text.Trim
+        connectionBuilder.Password = TextPassword.Text
         connectionBuilder.InitialCatalog = DatabaseName
         Dim connectionString As String = connectionBuilder.ConnectionString
         Dim connection As New System.Data.SqlClient.SqlConnection

@@ -19,11 +19,18 @@ Public Class frm007_連線網際網路診斷
         Dim ErrMsg As String = ""
         Dim xmlstr As String = ""
 
-        '//設定初值為監測OK 20080314
-        Panel1.BackColor = Color.Green
-        Panel2.BackColor = Color.Green
-        Panel3.BackColor = Color.Green
-        Panel4.BackColor = Color.Green
+        ' Every step starts red and unmarked, and turns green only when its own test passes, so
+        ' steps left untested, or marked by an earlier run, don't show as passed.
+        Panel1.BackColor = c紅
+        Panel2.BackColor = c紅
+        Panel3.BackColor = c紅
+        Panel4.BackColor = c紅
+        Label1.Text = ""
+        Label2.Text = ""
+        Label3.Text = ""
+        Label4.Text = ""
+        Label5.Text = ""
+        Label6.Text = ""
 
         ListBox1.Items.Clear()
         With ListBox1
@@ -257,8 +264,9 @@ Public Class frm007_連線網際網路診斷
                 End If
                 Application.DoEvents()
             Next
-            ' The "6." heading is added once per entry, so several DNS entries repeat it. Panel4
-            ' and Label6 keep the result of the last entry tested.
+            ' The "6." heading is added once per entry, so several DNS entries repeat it. The loop
+            ' stops at the first DNS server that answers, and Panel4 and Label6 keep the result of
+            ' the last entry tested.
             For i = 1 To dnsCount
 
                 Application.DoEvents()
@@ -276,7 +284,7 @@ Public Class frm007_連線網際網路診斷
                         .Items.Add("恭喜您，您應該可以正常連線到網際網路。")
                         Panel4.BackColor = c綠
                         .SelectedIndex = .Items.Count - 1
-
+                        Exit For
                     Else
                         Label6.Text = "失敗"
                         .Items.Add("連線 DNS :" & DNSIPs(i) & "測試失敗")

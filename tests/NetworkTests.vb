@@ -86,19 +86,25 @@ Public Class NetworkTests
                    Assert.Equal({Green, Green, Green, Green}, {tool.Panel1, tool.Panel2, tool.Panel3, tool.Panel4}.Select(Function(p) p.BackColor.ToArgb()))
                    Assert.Contains("目前閘道器IP: " & Gateway, tool.ListBox1.Items.Cast(Of String)())
                    Assert.Contains("連線到 DNS :" & Dns & "測試成功。", tool.ListBox1.Items.Cast(Of String)())
-                   Assert.Contains("連線到 DNS :" & Dns2 & "測試成功。", tool.ListBox1.Items.Cast(Of String)())
                    Assert.Contains("恭喜您，您應該可以正常連線到網際網路。", tool.ListBox1.Items.Cast(Of String)())
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub InternetDiagnosticGoesOnPastAnAbsentNeighbour()
-        Ui.Run(Sub()
-                   Dim tool = RunInternet(Unused)
-                   Assert.Equal("失敗", tool.Label4.Text)
-                   Assert.Equal(Red, tool.Panel2.BackColor.ToArgb())
-                   Assert.Equal({"OK", "OK"}, {tool.Label5.Text, tool.Label6.Text})
-               End Sub)
+    Public Sub InternetDiagnosticGoesOnPastAnAbsentNeighbourAndDnsServer()
+        Ip("route add unreachable " & Dns)
+        Try
+            Ui.Run(Sub()
+                       Dim tool = RunInternet(Unused)
+                       Assert.Equal("失敗", tool.Label4.Text)
+                       Assert.Equal(Red, tool.Panel2.BackColor.ToArgb())
+                       Assert.Equal({"OK", "OK"}, {tool.Label5.Text, tool.Label6.Text})
+                       Assert.Contains("連線 DNS :" & Dns & "測試失敗", tool.ListBox1.Items.Cast(Of String)())
+                       Assert.Contains("連線到 DNS :" & Dns2 & "測試成功。", tool.ListBox1.Items.Cast(Of String)())
+                   End Sub)
+        Finally
+            Ip("route del unreachable " & Dns)
+        End Try
     End Sub
 
     <Fact>

@@ -15,12 +15,14 @@ Public Class SqlTests
         End Try
     End Sub
 
-    ''' <summary>SQL連線測試 with the remote tab set to 127.0.0.1 and port.</summary>
+    ''' <summary>SQL連線測試 with the remote tab set to 127.0.0.1 and port, and the password typed in.</summary>
     Private Shared Function OpenRemote(ByVal port As Integer) As frm006_SQL連線測試
         Dim tool = Ui.OpenTool(Of frm006_SQL連線測試)(Function(m) m.Button31)
+        Assert.Equal("", tool.TextPassword.Text)
         tool.TabControl1.SelectedIndex = 1
         tool.ComboBox1.Text = "127.0.0.1"
         tool.TextPort.Text = CStr(port)
+        tool.TextPassword.Text = "pwsuser"
         Return tool
     End Function
 
