@@ -19,9 +19,9 @@ Public Class frm007_連線網際網路診斷
         Dim ErrMsg As String = ""
         Dim xmlstr As String = ""
 
-        ' Every step starts red and unmarked, and turns green only when its own test passes, so
-        ' steps left untested, or marked by an earlier run, don't show as passed.
-        Panel1.BackColor = c紅
+        ' Every step starts unmarked and panels 2 to 4 red, as Panel1 is below, each turning green
+        ' only when its own test passes, so steps left untested, or marked by an earlier run, don't
+        ' show as passed.
         Panel2.BackColor = c紅
         Panel3.BackColor = c紅
         Panel4.BackColor = c紅
