@@ -6,8 +6,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MainWindowOpensEachToolWindowFromItsButton()
         Ui.Run(Sub()
-                   Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-                   main.Show()
+                   Dim main As F000_IconMain = Ui.ShowMain()
                    Dim tools As New Dictionary(Of Button, Type) From {
                        {main.Button5, GetType(frm003_本機磁碟資訊)}, {main.Button27, GetType(frm004_邏輯磁碟資訊)},
                        {main.Button1, GetType(frm005_系統資料夾)}, {main.BtPrintWork, GetType(frm網路診斷程式)},
@@ -27,8 +26,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ExitAsksAndOnlyYesCloses()
         Ui.Run(Sub()
-                   Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-                   main.Show()
+                   Dim main As F000_IconMain = Ui.ShowMain()
                    Using answers As New Answers("No")
                        main.ToolStripButton11.PerformClick()
                        Assert.Equal({"結束離開?"}, answers.Messages)
@@ -44,8 +42,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MinimizeButtonMinimizes()
         Ui.Run(Sub()
-                   Dim main As F000_IconMain = MyProject.Forms.F000_IconMain
-                   main.Show()
+                   Dim main As F000_IconMain = Ui.ShowMain()
                    main.TS縮至工作列.PerformClick()
                    For i As Integer = 1 To 40
                        If main.WindowState = FormWindowState.Minimized Then Exit For

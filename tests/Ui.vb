@@ -52,11 +52,16 @@ Friend Module Ui
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
 
-    ''' <summary>Opens a tool window as the user does: from its button on the main window.</summary>
-    Public Function OpenTool(Of T As Form)(ByVal button As Func(Of NetWork.F000_IconMain, Button)) As T
+    ''' <summary>Shows the main window, the start's own instance of F000_IconMain.</summary>
+    Public Function ShowMain() As NetWork.F000_IconMain
         Dim main As NetWork.F000_IconMain = NetWork.My.MyProject.Forms.F000_IconMain
         main.Show()
-        button(main).PerformClick()
+        Return main
+    End Function
+
+    ''' <summary>Opens a tool window as the user does: from its button on the main window.</summary>
+    Public Function OpenTool(Of T As Form)(ByVal button As Func(Of NetWork.F000_IconMain, Button)) As T
+        button(ShowMain()).PerformClick()
         Return OpenForm(Of T)()
     End Function
 
