@@ -1,4 +1,0 @@
-Partial Class F000_IconMain
-    Inherits System.Windows.Forms.Form
-
-End Class
