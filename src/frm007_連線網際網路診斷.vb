@@ -15,9 +15,7 @@ Public Class frm007_連線網際網路診斷
         Dim c紅 As Color = Color.FromArgb(192, 64, 0)
 
         Dim strLocalIP As String
-        Dim ds_url_update As New DataSet
         Dim ErrMsg As String = ""
-        Dim xmlstr As String = ""
 
         ' Every step starts unmarked and panels 2 to 4 red, as Panel1 is below, each turning green
         ' only when its own test passes, so steps left untested, or marked by an earlier run, don't
@@ -41,7 +39,7 @@ Public Class frm007_連線網際網路診斷
             .Items.Add("1. 測試本機 127.0.0.1 ...")
             ' Panel1 turns red before the first test and only returns to green once step 3 passes,
             ' so it reads as unfinished until all three local checks succeed.
-            Panel1.BackColor = Color.FromArgb(192, 64, 0)
+            Panel1.BackColor = c紅
             ' Selecting the last item scrolls the list to the newest line.
             .SelectedIndex = .Items.Count - 1
             ' DoEvents lets the list repaint while the blocking tests run; it also handles clicks,
@@ -57,7 +55,7 @@ Public Class frm007_連線網際網路診斷
                 Label2.Text = "OK"
                 .Items.Add("本機 127.0.0.1 測試成功")
             Else
-                Panel1.BackColor = Color.FromArgb(192, 64, 0)
+                Panel1.BackColor = c紅
                 Label2.Text = "失敗"
                 .Items.Add("本機 127.0.0.1 測試失敗")
                 If ErrMsg <> "" Then
@@ -218,7 +216,7 @@ Public Class frm007_連線網際網路診斷
             If 取回網路組態DNS(GateWayIP, GatewayIPs, DNSIPs, dnsCount) Then
 
                 For i = 1 To dnsCount
-                    If GatewayIPs(i).ToString.Trim <> "" And GatewayIPs(i).ToString <> "0.0.0.0" Then
+                    If GatewayIPs(i).Trim <> "" And GatewayIPs(i) <> "0.0.0.0" Then
 
                         .Items.Add("現用網卡: " & GateWayIP)
                         .Items.Add("目前閘道器IP: " & GatewayIPs(i))
@@ -240,7 +238,7 @@ Public Class frm007_連線網際網路診斷
             ' A failing gateway does not end the run and the DNS step still runs. Panel3 and
             ' Label5 show the result of the last gateway tested.
             For i = 1 To dnsCount
-                If GatewayIPs(i).ToString.Trim <> "" And GatewayIPs(i).ToString <> "0.0.0.0" Then
+                If GatewayIPs(i).Trim <> "" And GatewayIPs(i) <> "0.0.0.0" Then
                     If IP連線測試(GatewayIPs(i), ErrMsg) Then
                         Label5.Text = "OK"
                         .Items.Add("閘道器:" & GatewayIPs(i) & "測試成功")
@@ -271,12 +269,11 @@ Public Class frm007_連線網際網路診斷
 
                 Application.DoEvents()
                 RadioButton6.Checked = True
-                ErrMsg = ""
                 .Items.Add("")
                 .Items.Add("6. 測試網際網路 。")
                 Application.DoEvents()
                 ErrMsg = ""
-                If DNSIPs(i).ToString.Trim <> "" And DNSIPs(i).ToString <> "0.0.0.0" Then
+                If DNSIPs(i).Trim <> "" And DNSIPs(i) <> "0.0.0.0" Then
                     If IP連線測試(DNSIPs(i), ErrMsg) Then
                         Label6.Text = "OK"
                         .Items.Add("連線到 DNS :" & DNSIPs(i) & "測試成功。")
