@@ -15,7 +15,7 @@ Partial Public Class F000_IconMain
     ''' value changes nothing. The font name is kept, but the size is always rebuilt as 9 and any
     ''' other style on the old font is dropped.
     ''' </summary>
-    Public Sub to字體加租(ByVal Lb As Label, ByVal f As Integer)
+    Public Sub to字體加粗(ByVal Lb As Label, ByVal f As Integer)
         Dim aryFont As FontStyle
         Dim ls字體 As String = Lb.Font.Name
         Dim li字體大小 As Integer = 9
@@ -117,7 +117,6 @@ Partial Public Class F000_IconMain
                 簡體中文ToolStripMenuItem.Checked = False
                 自動選擇ToolStripMenuItem.Checked = True
         End Select
-        Exit Sub
     End Sub
 
     Private Sub 使用權聲明ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 使用權聲明ToolStripMenuItem.Click

@@ -8,7 +8,6 @@ Module M001_網路診斷
         Cursor.Current = Cursors.WaitCursor
         Try
             Message = ""
-            Dim blnPingIsOK As Boolean = False
             Application.DoEvents()
             If My.Computer.Network.IsAvailable = True Then
                 測試本機網路 = True
@@ -18,11 +17,8 @@ Module M001_網路診斷
         Catch ex As Exception
             ' The function result keeps its default of False on this path.
             Message = ex.Message
-            GoTo 結束
         End Try
-結束:
         Cursor.Current = Cursors.Default
-        Exit Function
     End Function
 
     ''' <summary>
@@ -79,14 +75,11 @@ Module M001_網路診斷
             For IPLoop As Int16 = 0 To MaxIp - 1
                 IP(IPLoop) = IPAdressList(IPLoop).ToString()
             Next
-            GetIPaddress = IPAdressList(0).ToString()
-            Exit Function
         Catch ex As Exception
             MsgBox(ex.Message)
             ' This text is a message rather than an address, so callers cannot treat every result
             ' as an IP.
             GetIPaddress = "無法取得IP，"
-            Exit Function
         End Try
     End Function
 

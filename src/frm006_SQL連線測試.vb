@@ -30,8 +30,6 @@ Public Class frm006_SQL連線測試
             Exit Sub
         End If
 
-        Dim dataSet As New DataSet
-        Dim versionFound As String = ""
         Dim IsConnect As Boolean
 
         If TabControl1.SelectedIndex = 0 Then
@@ -312,7 +310,7 @@ Public Class frm006_SQL連線測試
             ToolStripStatusLabel1.Text = "搜尋結束"
             If ComboServerName.Text = "" Then
                 ' When nothing is found, Items(0) throws and the catch shows that message.
-                ComboServerName.Text = (ComboServerName.Items.Item(0)).ToString
+                ComboServerName.Text = ComboServerName.Items.Item(0).ToString
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
