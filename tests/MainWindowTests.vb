@@ -1,6 +1,6 @@
 Imports NetWork.My
 
-''' <summary>Jobs 1 to 4: the main window, its exit and minimize buttons, and the language setting.</summary>
+''' <summary>The main window, its exit and minimize buttons, and the language setting.</summary>
 Public Class MainWindowTests
 
     <Fact>

@@ -2,8 +2,8 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>
-''' Jobs 8 and 11, run by tests/run.sh inside its test network, whose addresses it hands on in
-''' NETWORK_TEST_* variables.
+''' 網路診斷程式 and 連線網際網路診斷, run by tests/run.sh inside its test network, whose
+''' addresses it hands on in NETWORK_TEST_* variables.
 ''' </summary>
 Public Class NetworkTests
 

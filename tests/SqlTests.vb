@@ -1,7 +1,7 @@
 Imports System.Net
 Imports StandIn = SqlServerStandIn.SqlServerStandIn
 
-''' <summary>Job 10: SQL連線測試 against the SQL Server stand-in of stubs/, on loopback.</summary>
+''' <summary>SQL連線測試 against the SQL Server stand-in of stubs/, on loopback.</summary>
 Public Class SqlTests
 
     ''' <summary>Runs body on the UI thread with a stand-in serving pwsuser/pwsuser and databases.</summary>

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports NetWork.My
 
-''' <summary>Jobs 5, 6, 7 and 9: the tool windows that work on this machine alone.</summary>
+''' <summary>The tool windows that work on this machine alone.</summary>
 Public Class ToolWindowTests
 
     <Fact>
